@@ -1,0 +1,53 @@
+Public Class Home
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+        Hyr.Show()
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Me.Close()
+
+    End Sub
+
+    Private Sub LibriBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+        Me.Validate()
+        Me.LibriBindingSource.EndEdit()
+        Me.TableAdapterManager.UpdateAll(Me.Biblioteka1DataSet)
+
+    End Sub
+
+    Private Sub Home_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' ClearBeforeFill is set, so each Fill replaces the table's rows.
+        Me.PerdoruesTableAdapter.Fill(Me.Biblioteka1DataSet.Perdorues)
+        Me.LibriTableAdapter.Fill(Me.Biblioteka1DataSet.Libri)
+
+    End Sub
+
+    Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
+        ' EndEdit commits the row still being edited in the bound text boxes or grid; without it
+        ' Update does not send that row.
+        Me.LibriBindingSource.EndEdit()
+        Me.LibriTableAdapter.Update(Me.Biblioteka1DataSet)
+
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Me.PerdoruesBindingSource.EndEdit()
+        ' Borrowers are saved through their own adapter, since the TableAdapterManager has no
+        ' Perdorues adapter set.
+        Me.PerdoruesTableAdapter.Update(Me.Biblioteka1DataSet)
+
+    End Sub
+
+    Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+        Me.PerdoruesBindingSource.EndEdit()
+        Me.PerdoruesTableAdapter.Update(Me.Biblioteka1DataSet)
+
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.LibriBindingSource.EndEdit()
+        Me.LibriTableAdapter.Update(Me.Biblioteka1DataSet)
+    End Sub
+End Class
