@@ -387,6 +387,7 @@ Partial Class Home
         '
         'LibriDataGridView
         '
+        Me.LibriDataGridView.AllowUserToAddRows = False
         Me.LibriDataGridView.AutoGenerateColumns = False
         Me.LibriDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         Me.LibriDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -520,6 +521,7 @@ Partial Class Home
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.BackgroundColor = System.Drawing.SystemColors.Window
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -652,6 +654,7 @@ Partial Class Home
         '
         'PerdoruesDataGridView
         '
+        Me.PerdoruesDataGridView.AllowUserToAddRows = False
         Me.PerdoruesDataGridView.AutoGenerateColumns = False
         Me.PerdoruesDataGridView.BackgroundColor = System.Drawing.SystemColors.Window
         Me.PerdoruesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
