@@ -10,8 +10,10 @@ Public Class Home
 
     End Sub
 
-    Private Sub LibriBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs)
+    Private Sub LibriBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         Me.Validate()
+        ' Mono's Validate does nothing: the cell still being typed in is handed to its row here.
+        Me.DataGridView1.EndEdit()
         Me.LibriBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Biblioteka1DataSet)
 
@@ -25,8 +27,10 @@ Public Class Home
     End Sub
 
     Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
-        ' EndEdit commits the row still being edited in the bound text boxes or grid; without it
-        ' Update does not send that row.
+        ' A toolstrip button takes no focus, so the field still being typed in is not left: ValidateChildren
+        ' hands its text to the row (Mono's Validate does nothing). EndEdit commits the row still being
+        ' edited in the bound text boxes or grid; without it Update does not send that row.
+        Me.ValidateChildren()
         Me.LibriBindingSource.EndEdit()
         Me.LibriTableAdapter.Update(Me.Biblioteka1DataSet)
 
@@ -41,9 +45,16 @@ Public Class Home
     End Sub
 
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
+        Me.ValidateChildren()
         Me.PerdoruesBindingSource.EndEdit()
         Me.PerdoruesTableAdapter.Update(Me.Biblioteka1DataSet)
 
+    End Sub
+
+    Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles LibriBindingSource.ListChanged, PerdoruesBindingSource.ListChanged
+        ' Under Mono a navigator's add button leaves the position where it was, and the fields would
+        ' show, and overwrite, the row before: the row just added is made the current one.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CType(sender, BindingSource).Position = e.NewIndex
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
