@@ -23,6 +23,10 @@ Public Class Home
         ' ClearBeforeFill is set, so each Fill replaces the table's rows.
         Me.PerdoruesTableAdapter.Fill(Me.Biblioteka1DataSet.Perdorues)
         Me.LibriTableAdapter.Fill(Me.Biblioteka1DataSet.Libri)
+        ' An empty number field is null, as on .NET; Mono's Binding refuses the empty text.
+        For Each field In {IDTextBox, CmimiTextBox, SasiaTextBox, IDTextBox2, ID_e_LibritTextBox}
+            AddHandler field.DataBindings("Text").Parse, Sub(binding, args) If "".Equals(args.Value) Then args.Value = DBNull.Value
+        Next
 
     End Sub
 

@@ -93,4 +93,33 @@ Public Class SaveTests
                          database.Rows("SELECT ID, ""Titulli i librit"" FROM Libri ORDER BY ID"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub EmptyNumberFieldsAreSavedAsNullAndHomeStillCloses()
+        Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
+            home.Show()
+            home.TabControl1.SelectedTab = home.TabPage3
+            home.ToolStripButton8.PerformClick()
+            TypeInto(home.IDTextBox2, "3")
+            TypeInto(home.EmriTextBox, "Drita")
+            home.Button3.Focus()
+            home.Button3.PerformClick()
+            Assert.Equal("3|Drita|||", database.Rows("SELECT * FROM Perdorues WHERE ID = 3").Single())
+            home.TabControl1.SelectedTab = home.TabPage4
+            home.Button2.PerformClick()
+            Assert.False(home.Visible, "Mbyll leaves Home open")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RuajTeDhenatTakesTheTitleTypedAfterEmptyNumberFields()
+        Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
+            home.Show()
+            home.BindingNavigatorAddNewItem.PerformClick()
+            TypeInto(home.IDTextBox, "4")
+            TypeInto(home.Titulli_i_libritTextBox, "Prilli i thyer")
+            home.SaveToolStripButton.PerformClick()
+            Assert.Equal("4|Prilli i thyer|||", database.Rows("SELECT * FROM Libri WHERE ID = 4").Single())
+        End Using
+    End Sub
 End Class
