@@ -10,10 +10,31 @@ Public Class Home
 
     End Sub
 
+    Private Sub NavigatorButton_Click(sender As Object, e As EventArgs) Handles _
+            BindingNavigatorMoveFirstItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveNextItem.Click,
+            BindingNavigatorMoveLastItem.Click, BindingNavigatorAddNewItem.Click, BindingNavigatorDeleteItem.Click, SaveToolStripButton.Click,
+            ToolStripButton1.Click, ToolStripButton2.Click, ToolStripButton3.Click, ToolStripButton4.Click, ToolStripButton5.Click,
+            ToolStripButton6.Click, ToolStripButton7.Click, ToolStripButton8.Click, ToolStripButton9.Click, ToolStripButton10.Click,
+            ToolStripButton12.Click, ToolStripButton13.Click
+        ' A navigator's button takes no focus, and under Mono neither its move nor a save takes the field or grid
+        ' cell still being typed in, as .NET does: they are handed to their row here, before the button acts
+        ' (this handler stands before the save handlers, so it is joined to the buttons first). Only the field
+        ' that has the focus is taken: the others may not show what a grid has put in the row. A number that
+        ' cannot be read is not taken, as on .NET.
+        For Each field In {IDTextBox, Titulli_i_libritTextBox, AutoriTextBox, CmimiTextBox, SasiaTextBox,
+                           IDTextBox2, EmriTextBox, MbiemriTextBox, KlasaTextBox, ID_e_LibritTextBox}
+            Try
+                If field.Focused Then field.DataBindings("Text").WriteValue()
+            Catch unreadable As ArgumentException
+            End Try
+        Next
+        For Each grid In {LibriDataGridView, DataGridView1, PerdoruesDataGridView}
+            grid.EndEdit()
+        Next
+    End Sub
+
     Private Sub LibriBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         Me.Validate()
-        ' Mono's Validate does nothing: the cell still being typed in is handed to its row here.
-        Me.DataGridView1.EndEdit()
         Me.LibriBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Biblioteka1DataSet)
 
@@ -31,10 +52,8 @@ Public Class Home
     End Sub
 
     Private Sub SaveToolStripButton_Click(sender As Object, e As EventArgs) Handles SaveToolStripButton.Click
-        ' A toolstrip button takes no focus, so the field still being typed in is not left: ValidateChildren
-        ' hands its text to the row (Mono's Validate does nothing). EndEdit commits the row still being
-        ' edited in the bound text boxes or grid; without it Update does not send that row.
-        Me.ValidateChildren()
+        ' EndEdit commits the row still being edited in the bound text boxes or grid; without it
+        ' Update does not send that row.
         Me.LibriBindingSource.EndEdit()
         Me.LibriTableAdapter.Update(Me.Biblioteka1DataSet)
 
@@ -49,7 +68,6 @@ Public Class Home
     End Sub
 
     Private Sub ToolStripButton10_Click(sender As Object, e As EventArgs) Handles ToolStripButton10.Click
-        Me.ValidateChildren()
         Me.PerdoruesBindingSource.EndEdit()
         Me.PerdoruesTableAdapter.Update(Me.Biblioteka1DataSet)
 

@@ -112,14 +112,35 @@ Public Class SaveTests
     End Sub
 
     <Fact>
-    Public Sub RuajTeDhenatTakesTheTitleTypedAfterEmptyNumberFields()
+    Public Sub NavigatorButtonsTakeTheFieldStillBeingTypedIn()
         Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
             home.Show()
-            home.BindingNavigatorAddNewItem.PerformClick()
-            TypeInto(home.IDTextBox, "4")
-            TypeInto(home.Titulli_i_libritTextBox, "Prilli i thyer")
+            TypeInto(home.Titulli_i_libritTextBox, "Lulet e veres (ndryshuar)")
+            home.BindingNavigatorMoveNextItem.PerformClick()
+            home.BindingNavigatorMovePreviousItem.PerformClick()
             home.SaveToolStripButton.PerformClick()
-            Assert.Equal("4|Prilli i thyer|||", database.Rows("SELECT * FROM Libri WHERE ID = 4").Single())
+            Assert.Equal("1|Lulet e veres (ndryshuar)", database.Rows("SELECT ID, ""Titulli i librit"" FROM Libri WHERE ID = 1").Single())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RuajTeDhenatTakesTheGridCellStillBeingTypedIn()
+        Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
+            home.Show()
+            TypeInto(home.LibriDataGridView, 1, 2, "Kadare")
+            home.SaveToolStripButton.PerformClick()
+            Assert.Equal("2|Kadare", database.Rows("SELECT ID, Autori FROM Libri WHERE ID = 2").Single())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ANumberThatCannotBeReadIsNotTakenAndTheButtonStillActs()
+        Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
+            home.Show()
+            TypeInto(home.CmimiTextBox, "4x5")
+            home.BindingNavigatorMoveNextItem.PerformClick()
+            home.SaveToolStripButton.PerformClick()
+            Assert.Equal("2 450.5", $"{home.IDTextBox.Text} {database.Rows("SELECT Cmimi FROM Libri WHERE ID = 1").Single()}")
         End Using
     End Sub
 End Class
