@@ -75,8 +75,16 @@ Public Class Home
 
     Private Sub BindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles LibriBindingSource.ListChanged, PerdoruesBindingSource.ListChanged
         ' Under Mono a navigator's add button leaves the position where it was, and the fields would
-        ' show, and overwrite, the row before: the row just added is made the current one.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then CType(sender, BindingSource).Position = e.NewIndex
+        ' show, and overwrite, the row before: the row just added is made the current one. When that row
+        ' is committed, Mono raises ItemAdded again and each bound grid adds a blank row for it: the
+        ' grids are made anew from the list once the event is over.
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        Dim source = CType(sender, BindingSource)
+        If CType(source(e.NewIndex), DataRowView).IsNew Then
+            source.Position = e.NewIndex
+        Else
+            BeginInvoke(Sub() source.ResetBindings(False))
+        End If
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click

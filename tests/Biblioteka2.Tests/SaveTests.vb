@@ -143,4 +143,18 @@ Public Class SaveTests
             Assert.Equal("2 450.5", $"{home.IDTextBox.Text} {database.Rows("SELECT Cmimi FROM Libri WHERE ID = 1").Single()}")
         End Using
     End Sub
+
+    <Fact>
+    Public Sub SavedNewBooksLeaveNoBlankRowInEitherGrid()
+        Using database As New TestDatabase(), home As New Global.Biblioteka2.Home()
+            home.Show()
+            For Each id In {"4", "5"}
+                home.BindingNavigatorAddNewItem.PerformClick()
+                TypeInto(home.IDTextBox, id)
+                home.SaveToolStripButton.PerformClick()
+            Next
+            Application.DoEvents()
+            Assert.Equal({5, 5, 5}, {home.LibriBindingSource.Count, home.LibriDataGridView.Rows.Count, home.DataGridView1.Rows.Count})
+        End Using
+    End Sub
 End Class
