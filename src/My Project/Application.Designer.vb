@@ -14,6 +14,13 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Biblioteka2.Hyr
         End Sub
+
+        ' An error in a click shows its message and the program goes on where it was, as on .NET; under
+        ' Mono it would end the window's message loop and leave the hidden Hyr running.
+        Private Sub MyApplication_UnhandledException(sender As Object, e As Global.Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
+            MessageBox.Show(e.Exception.Message)
+            e.ExitApplication = False
+        End Sub
     End Class
 
 End Namespace
