@@ -33,6 +33,19 @@ Public Class Home
         Next
     End Sub
 
+    Private Sub PositionItem_Accept(sender As Object, e As EventArgs) Handles _
+            BindingNavigatorPositionItem.KeyDown, BindingNavigatorPositionItem.LostFocus, ToolStripTextBox1.KeyDown,
+            ToolStripTextBox1.LostFocus, ToolStripTextBox2.KeyDown, ToolStripTextBox2.LostFocus
+        ' Under Mono a navigator does not go to the position typed in its box, as .NET does on Enter or
+        ' when the box is left; a text that is not a number leaves the position where it was.
+        If TypeOf e Is KeyEventArgs AndAlso CType(e, KeyEventArgs).KeyCode <> Keys.Enter Then Return
+        Dim box = CType(sender, ToolStripTextBox)
+        Dim source = CType(box.Owner, BindingNavigator).BindingSource
+        Dim position As Integer
+        If Integer.TryParse(box.Text, position) Then source.Position = position - 1
+        box.Text = (source.Position + 1).ToString()
+    End Sub
+
     Private Sub LibriBindingNavigatorSaveItem_Click(sender As Object, e As EventArgs) Handles ToolStripButton3.Click
         Me.Validate()
         Me.LibriBindingSource.EndEdit()

@@ -31,6 +31,14 @@ Public Class HomeTests
             home.BindingNavigatorMoveFirstItem.PerformClick()
             home.BindingNavigatorMoveNextItem.PerformClick()
             Assert.Equal("2 Kronike ne gur 2 nga 3 2 nga 3 1 1", state())
+            ' A position typed in the box is taken on Enter, or when the box is left if it is a number.
+            TypeInto(home.BindingNavigatorPositionItem, "3")
+            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).
+                Invoke(home.BindingNavigatorPositionItem.TextBox, {New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("3 Keshtjella 3 nga 3 3 nga 3 2 2", state())
+            TypeInto(home.BindingNavigatorPositionItem, "x")
+            home.IDTextBox.Focus()
+            Assert.Equal("3 Keshtjella 3 nga 3 3 nga 3 2 2", state())
 
             home.TabControl1.SelectedTab = home.TabPage2
             home.ToolStripButton7.PerformClick()
@@ -38,6 +46,11 @@ Public Class HomeTests
             home.ToolStripButton4.PerformClick()
             Assert.Equal("1 Lulet e veres 1 nga 3 1 nga 3 0 0", state())
         End Using
+    End Sub
+
+    Private Shared Sub TypeInto(box As ToolStripTextBox, text As String)
+        box.Focus()
+        box.Text = text
     End Sub
 
     <Fact>
